@@ -30,4 +30,47 @@ Public Class Form1
         MessageBox.Show("Brak falownika serii " & seria & " z zasilaniem " & zasilanie & "-fazowym dla takiego silnika.", Me.Text)
     End Sub
 
+    'Osprzęt: w miejscu GroupBox4 kolejne niepuste pozycje osprzętu z GroupBox3, nazwane jak tam; reszta miejsc pusta.
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Dim nazwy() As Label = {Label5, Label6, Label7, Label8, Label9, Label10, Label11, Label12}
+        Dim symbole() As TextBox = {TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10}
+        Dim n As Integer = 0
+        For i As Integer = 0 To symbole.Length - 1
+            If symbole(i).Text <> "" Then
+                n += 1
+                Osprzet.Controls("Osprzet_symbol_" & n).Text = symbole(i).Text
+                Osprzet.Controls("Osprzet_opis_" & n).Text = nazwy(i).Text
+            End If
+        Next
+        For i As Integer = n + 1 To 16
+            Osprzet.Controls("Osprzet_symbol_" & i).Text = ""
+            Osprzet.Controls("Osprzet_opis_" & i).Text = ""
+        Next
+        Osprzet_seria.Text = "Seria: " & Label19.Text
+        GroupBox4.Visible = False
+        Osprzet.Visible = True
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Osprzet.Visible = False
+        GroupBox4.Visible = True
+    End Sub
+
+    Private Sub KontaktToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KontaktToolStripMenuItem.Click
+        Kontakt.BringToFront()
+        Kontakt.Visible = True
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Kontakt.Visible = False
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        Process.Start("http://" & LinkLabel1.Text)
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
 End Class

@@ -118,4 +118,50 @@ Public Class Form1Tests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Osprzet_pokazuje_osprzet_dobranego_falownika_a_Powrot_wraca()
+        Using okno = Otworz()
+            Assert.False(Komunikat(AddressOf okno.Button2.PerformClick))
+            Dim wiersz As DataRow = Dane.Select("Model = '" & okno.TextBox11.Text & "'")(0)
+            Dim kolumny() As String = {"Zabezpieczenie", "Filtr_wej_A", "Filtr_wej_B", "FOOTPRINT", "Stycznik", "Filtr_wyj", "Modul_ham", "Rezystor"}
+            Dim nazwy() As Label = {okno.Label5, okno.Label6, okno.Label7, okno.Label8, okno.Label9, okno.Label10, okno.Label11, okno.Label12}
+            Dim oczekiwane As New List(Of String)
+            For i As Integer = 0 To kolumny.Length - 1
+                If Not IsDBNull(wiersz(kolumny(i))) Then oczekiwane.Add(wiersz(kolumny(i)) & " | " & nazwy(i).Text)
+            Next
+            okno.Button3.PerformClick()
+            Dim pokazane As New List(Of String)
+            For i As Integer = 1 To 16
+                Dim symbol As String = okno.Osprzet.Controls("Osprzet_symbol_" & i).Text
+                Dim opis As String = okno.Osprzet.Controls("Osprzet_opis_" & i).Text
+                If i > oczekiwane.Count Then Assert.Equal("", symbol & opis) Else pokazane.Add(symbol & " | " & opis)
+            Next
+            Assert.Equal(oczekiwane, pokazane)
+            Assert.Equal("Seria: " & wiersz("Seria"), okno.Osprzet_seria.Text)
+            Assert.True(okno.Osprzet.Visible And Not okno.GroupBox4.Visible)
+            okno.Button5.PerformClick()
+            Assert.True(okno.GroupBox4.Visible And Not okno.Osprzet.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Kontakt_pokazuje_panel_a_Powrot_go_chowa()
+        Using okno = Otworz()
+            okno.KontaktToolStripMenuItem.PerformClick()
+            Assert.True(okno.Kontakt.Visible)
+            okno.Button4.PerformClick()
+            Assert.False(okno.Kontakt.Visible)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub Wyjscie_zamyka_okno(zMenu As Boolean)
+        Using okno = Otworz()
+            If zMenu Then okno.ExitToolStripMenuItem.PerformClick() Else okno.Button1.PerformClick()
+            Assert.True(okno.IsDisposed)
+        End Using
+    End Sub
+
 End Class
