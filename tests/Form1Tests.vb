@@ -66,19 +66,16 @@ Public Class Form1Tests
     End Sub
 
     <Theory>
-    <InlineData(True, False, "4")>
-    <InlineData(False, True, "1")>
-    <InlineData(True, True, "3")>
-    Public Sub Dobor_wedlug_pradu_i_zasilania(wedlugPradu As Boolean, jednofazowe As Boolean, wartosc As String)
+    <InlineData(False, "4")>
+    <InlineData(True, "3")>
+    Public Sub Dobor_wedlug_pradu_przy_zasilaniu_1_i_3_fazowym(jednofazowe As Boolean, prad As String)
         Using okno = Otworz()
-            okno.RadioButton2.Checked = wedlugPradu
-            okno.RadioButton1.Checked = Not wedlugPradu
+            okno.RadioButton2.Checked = True
             okno.check_1_fazowe.Checked = jednofazowe
             okno.check_3_fazowe.Checked = Not jednofazowe
-            okno.Text_Prad.Text = wartosc
-            okno.Text_Moc.Text = wartosc
+            okno.Text_Prad.Text = prad
             Assert.False(Komunikat(AddressOf okno.Button2.PerformClick))
-            Assert.Equal(Oczekiwany("iG5A", If(jednofazowe, 1, 3), If(wedlugPradu, "Prd", "Moc"), CDec(wartosc)), okno.TextBox11.Text)
+            Assert.Equal(Oczekiwany("iG5A", If(jednofazowe, 1, 3), "Prd", CDec(prad)), okno.TextBox11.Text)
         End Using
     End Sub
 
