@@ -21,8 +21,8 @@ Public Class Form1
         End If
         Dim seria As String = If(cmbFalSeria.SelectedIndex < 0, "iG5A", cmbFalSeria.Text)
         Dim zasilanie As Integer = If(check_1_fazowe.Checked, 1, 3)
-        For Each wiersz As DataRow In Fal_LS.FALOWNIKI.Select("Zasilanie = " & zasilanie, kolumna)
-            If wiersz("Seria") = seria AndAlso wiersz(kolumna) >= wartosc Then
+        For Each wiersz As DataRow In Fal_LS.FALOWNIKI.Select("", kolumna)
+            If wiersz("Seria") = seria AndAlso wiersz("Zasilanie") = zasilanie AndAlso wiersz(kolumna) >= wartosc Then
                 FALOWNIKIBindingSource.Position = FALOWNIKIBindingSource.Find("ID", wiersz("ID"))
                 Return
             End If
