@@ -11,7 +11,8 @@ Public Class Form1
         Version.Text = "v" & Me.ProductVersion
     End Sub
 
-    'Dobór: najmniejszy falownik wybranej serii i zasilania o mocy (lub prądzie) nie mniejszej niż silnika.
+    'Dobór: najmniejszy falownik wybranej serii i zasilania o mocy (lub prądzie) nie mniejszej niż silnika;
+    'otwarty panel osprzętu pokazuje wtedy osprzęt nowego falownika.
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click, cmbFalSeria.SelectedIndexChanged
         Dim kolumna As String = If(RadioButton2.Checked, "Prd", "Moc")
         Dim wartosc As Decimal
@@ -24,6 +25,7 @@ Public Class Form1
         For Each wiersz As DataRow In Fal_LS.FALOWNIKI.Select("", kolumna)
             If wiersz("Seria") = seria AndAlso wiersz("Zasilanie") = zasilanie AndAlso wiersz(kolumna) >= wartosc Then
                 FALOWNIKIBindingSource.Position = FALOWNIKIBindingSource.Find("ID", wiersz("ID"))
+                If Osprzet.Visible Then Button3_Click(sender, e)
                 Return
             End If
         Next

@@ -118,24 +118,30 @@ Public Class Form1Tests
     <Fact>
     Public Sub Osprzet_pokazuje_osprzet_dobranego_falownika_a_Powrot_wraca()
         Using okno = Otworz()
-            Assert.False(Komunikat(AddressOf okno.Button2.PerformClick))
-            Dim wiersz As DataRow = Dane.Select("Model = '" & okno.TextBox11.Text & "'")(0)
-            Dim kolumny() As String = {"Zabezpieczenie", "Filtr_wej_A", "Filtr_wej_B", "FOOTPRINT", "Stycznik", "Filtr_wyj", "Modul_ham", "Rezystor"}
-            Dim nazwy() As Label = {okno.Label5, okno.Label6, okno.Label7, okno.Label8, okno.Label9, okno.Label10, okno.Label11, okno.Label12}
-            Dim oczekiwane As New List(Of String)
-            For i As Integer = 0 To kolumny.Length - 1
-                If Not IsDBNull(wiersz(kolumny(i))) Then oczekiwane.Add(wiersz(kolumny(i)) & " | " & nazwy(i).Text)
+            'Drugi Dobór przy otwartym panelu osprzętu: panel ma pokazać osprzęt nowego falownika.
+            For Each moc As String In {"2", "4"}
+                okno.Text_Moc.Text = moc
+                Assert.False(Komunikat(AddressOf okno.Button2.PerformClick))
+                Dim wiersz As DataRow = Dane.Select("Model = '" & okno.TextBox11.Text & "'")(0)
+                Dim kolumny() As String = {"Zabezpieczenie", "Filtr_wej_A", "Filtr_wej_B", "FOOTPRINT", "Stycznik", "Filtr_wyj", "Modul_ham", "Rezystor"}
+                Dim nazwy() As Label = {okno.Label5, okno.Label6, okno.Label7, okno.Label8, okno.Label9, okno.Label10, okno.Label11, okno.Label12}
+                Dim oczekiwane As New List(Of String)
+                For i As Integer = 0 To kolumny.Length - 1
+                    If Not IsDBNull(wiersz(kolumny(i))) Then oczekiwane.Add(wiersz(kolumny(i)) & " | " & nazwy(i).Text)
+                Next
+                If Not okno.Osprzet.Visible Then okno.Button3.PerformClick()
+                Dim pokazane As New List(Of String)
+                For i As Integer = 1 To 16
+                    Dim symbol As String = okno.Osprzet.Controls("Osprzet_symbol_" & i).Text
+                    Dim opis As String = okno.Osprzet.Controls("Osprzet_opis_" & i).Text
+                    If i > oczekiwane.Count Then Assert.Equal("", symbol & opis) Else pokazane.Add(symbol & " | " & opis)
+                Next
+                Assert.Equal(oczekiwane, pokazane)
+                'Każda część osprzętu na liście raz.
+                Assert.Equal(pokazane.Count, pokazane.Select(Function(p) p.Split("|"c)(0)).Distinct().Count())
+                Assert.Equal("Seria: " & wiersz("Seria"), okno.Osprzet_seria.Text)
+                Assert.True(okno.Osprzet.Visible And Not okno.GroupBox4.Visible)
             Next
-            okno.Button3.PerformClick()
-            Dim pokazane As New List(Of String)
-            For i As Integer = 1 To 16
-                Dim symbol As String = okno.Osprzet.Controls("Osprzet_symbol_" & i).Text
-                Dim opis As String = okno.Osprzet.Controls("Osprzet_opis_" & i).Text
-                If i > oczekiwane.Count Then Assert.Equal("", symbol & opis) Else pokazane.Add(symbol & " | " & opis)
-            Next
-            Assert.Equal(oczekiwane, pokazane)
-            Assert.Equal("Seria: " & wiersz("Seria"), okno.Osprzet_seria.Text)
-            Assert.True(okno.Osprzet.Visible And Not okno.GroupBox4.Visible)
             okno.Button5.PerformClick()
             Assert.True(okno.GroupBox4.Visible And Not okno.Osprzet.Visible)
         End Using
